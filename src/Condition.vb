@@ -1,0 +1,6 @@
+Public Class Condition
+
+    Private Sub CloseButton_Click(sender As Object, e As EventArgs) Handles CloseButton.Click
+        Me.Close()
+    End Sub
+End Class
