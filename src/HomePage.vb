@@ -1,8 +1,10 @@
 Public Class HomePage
 
     Private Sub HomePage_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
-        ' Lets the DoWork handlers below set control text, visibility and list items from worker
-        ' threads; without it those writes throw when running under the debugger.
+        ' Lets the DoWork handlers below read the IDs and the index from worker threads; without it
+        ' those reads throw when running under the debugger. They only download: the controls are
+        ' filled in the RunWorkerCompleted handlers on this form's thread, since Mono's Windows
+        ' Forms hangs or crashes on control writes from a worker thread.
         Control.CheckForIllegalCrossThreadCalls = False
         LoadGate.RunWorkerAsync()
     End Sub
@@ -13,13 +15,17 @@ Public Class HomePage
         SendNewTopics.ShowDialog()
     End Sub
     Private Sub LoadGate_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles LoadGate.DoWork
-        ' Any failure in the download or the ID setup jumps to the end, so no article worker is
-        ' started and the panels stay empty.
+        Dim client As New System.Net.WebClient()
+        e.Result = client.DownloadString(ConfigurationManager.AppSettings("GateUrl"))
+    End Sub
+
+    Private Sub LoadGate_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles LoadGate.RunWorkerCompleted
+        ' Any failure in the download (e.Result then throws) or the ID setup jumps to the end, so
+        ' no article worker is started and the panels stay empty.
         On Error GoTo L0
         Dim Delim() = {vbCrLf}
-        Dim client As New System.Net.WebClient()
         Dim data As String
-        data = client.DownloadString("https://files.example/Gate.txt")
+        data = e.Result
         Dim lines() = data.Split(Delim, StringSplitOptions.None)
         For Each line As String In lines
             GateList.Items.Add(line)
@@ -52,6 +58,11 @@ L0:
     ''' IDs.
     ''' </summary>
     Private Sub Load0_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles Load0.DoWork
+        Dim client As New System.Net.WebClient()
+        e.Result = client.DownloadString(GateList.Items(ID0.Text)) ' Download Items from url
+    End Sub
+
+    Private Sub Load0_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles Load0.RunWorkerCompleted
         On Error Resume Next
 
         ' A negative ID means there is no article for this slot, for example on the last page or
@@ -64,12 +75,11 @@ L0:
 
         Me.Panel0.Visible = True
         Dim Delim() = {vbCrLf}
-        Dim client As New System.Net.WebClient()
         Dim data As String
         ' Article file lines: 0 title, 1 picture URL, 2 notes, 3 article link. Under Resume Next a
-        ' failing step is skipped, so a failed download or a short file can leave this panel with
-        ' its earlier title and notes.
-        data = client.DownloadString(GateList.Items(ID0.Text)) ' Download Items from url
+        ' failing step is skipped, so a failed download (e.Result then throws) or a short file can
+        ' leave this panel with its earlier title and notes.
+        data = e.Result
         Dim lines() = data.Split(Delim, StringSplitOptions.None)
         ListBox0.Items.Clear()
         For Each line As String In lines
@@ -80,13 +90,18 @@ L0:
         Notes0.Text = ListBox0.Items(2)     ' Attach the Notes to the box
         Photo0.SizeMode = PictureBoxSizeMode.Zoom
         Photo0.WaitOnLoad = False
-        ' Loads the picture without blocking this worker; the image appears when its own download
+        ' Loads the picture without blocking the form; the image appears when its own download
         ' finishes.
         Photo0.LoadAsync(ListBox0.Items(1))     ' Attach the Link Photo to the box
 
     End Sub
 
     Private Sub Load1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles Load1.DoWork
+        Dim client As New System.Net.WebClient()
+        e.Result = client.DownloadString(GateList.Items(ID1.Text)) ' Download Items from url
+    End Sub
+
+    Private Sub Load1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles Load1.RunWorkerCompleted
         On Error Resume Next
 
         If ID1.Text < 0 Then
@@ -95,9 +110,8 @@ L0:
         End If
         Me.Panel1.Visible = True
         Dim Delim() = {vbCrLf}
-        Dim client As New System.Net.WebClient()
         Dim data As String
-        data = client.DownloadString(GateList.Items(ID1.Text)) ' Download Items from url
+        data = e.Result
         Dim lines() = data.Split(Delim, StringSplitOptions.None)
         ListBox1.Items.Clear()
         For Each line As String In lines
@@ -113,6 +127,11 @@ L0:
     End Sub
 
     Private Sub Load2_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles Load2.DoWork
+        Dim client As New System.Net.WebClient()
+        e.Result = client.DownloadString(GateList.Items(ID2.Text)) ' Download Items from url
+    End Sub
+
+    Private Sub Load2_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles Load2.RunWorkerCompleted
         On Error Resume Next
 
         If ID2.Text < 0 Then
@@ -121,9 +140,8 @@ L0:
         End If
         Me.Panel2.Visible = True
         Dim Delim() = {vbCrLf}
-        Dim client As New System.Net.WebClient()
         Dim data As String
-        data = client.DownloadString(GateList.Items(ID2.Text)) ' Download Items from url
+        data = e.Result
         Dim lines() = data.Split(Delim, StringSplitOptions.None)
         ListBox2.Items.Clear()
         For Each line As String In lines
@@ -139,6 +157,11 @@ L0:
     End Sub
 
     Private Sub Load3_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles Load3.DoWork
+        Dim client As New System.Net.WebClient()
+        e.Result = client.DownloadString(GateList.Items(ID3.Text)) ' Download Items from url
+    End Sub
+
+    Private Sub Load3_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles Load3.RunWorkerCompleted
         On Error Resume Next
 
         If ID3.Text < 0 Then
@@ -147,10 +170,9 @@ L0:
         End If
         Me.Panel3.Visible = True
         Dim Delim() = {vbCrLf}
-        Dim client As New System.Net.WebClient()
         Dim data As String
 
-        data = client.DownloadString(GateList.Items(ID3.Text)) ' Download Items from url
+        data = e.Result
         Dim lines() = data.Split(Delim, StringSplitOptions.None)
         ListBox3.Items.Clear()
         For Each line As String In lines
@@ -165,6 +187,11 @@ L0:
     End Sub
 
     Private Sub Load4_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles Load4.DoWork
+        Dim client As New System.Net.WebClient()
+        e.Result = client.DownloadString(GateList.Items(ID4.Text)) ' Download Items from url
+    End Sub
+
+    Private Sub Load4_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles Load4.RunWorkerCompleted
         On Error Resume Next
 
         If ID4.Text < 0 Then
@@ -173,9 +200,8 @@ L0:
         End If
         Me.Panel4.Visible = True
         Dim Delim() = {vbCrLf}
-        Dim client As New System.Net.WebClient()
         Dim data As String
-        data = client.DownloadString(GateList.Items(ID4.Text)) ' Download Items from url
+        data = e.Result
         Dim lines() = data.Split(Delim, StringSplitOptions.None)
         ListBox4.Items.Clear()
         For Each line As String In lines
@@ -191,6 +217,11 @@ L0:
     End Sub
 
     Private Sub Load5_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles Load5.DoWork
+        Dim client As New System.Net.WebClient()
+        e.Result = client.DownloadString(GateList.Items(ID5.Text)) ' Download Items from url
+    End Sub
+
+    Private Sub Load5_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles Load5.RunWorkerCompleted
         On Error Resume Next
 
         If ID5.Text < 0 Then
@@ -199,9 +230,8 @@ L0:
         End If
         Me.Panel5.Visible = True
         Dim Delim() = {vbCrLf}
-        Dim client As New System.Net.WebClient()
         Dim data As String
-        data = client.DownloadString(GateList.Items(ID5.Text)) ' Download Items from url
+        data = e.Result
         Dim lines() = data.Split(Delim, StringSplitOptions.None)
         ListBox5.Items.Clear()
         For Each line As String In lines

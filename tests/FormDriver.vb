@@ -1,13 +1,30 @@
-' Drives the program's forms the way a person does: the forms run on a thread of their own
-' with a message loop, and a timer runs each step in turn; a step answers False to be run
-' again on the next tick. When the steps are done, the open forms are closed from the top.
+' Drives the program's forms the way a person does: the forms run on one thread with a message
+' loop, the same for every test (Mono's WindowsFormsSynchronizationContext posts the workers'
+' completions to the first thread that made a control), and a timer runs each step in turn; a
+' step answers False to be run again on the next tick. When the steps are done, the open forms
+' are closed from the top.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Module FormDriver
 
+    Private ReadOnly work As New Concurrent.BlockingCollection(Of Action)
+    Private ReadOnly ui As Thread = StartUi()
+
+    Private Function StartUi() As Thread
+        Dim thread As New Thread(Sub()
+                                     Do
+                                         work.Take()()
+                                     Loop
+                                 End Sub) With {.IsBackground = True}
+        thread.SetApartmentState(ApartmentState.STA)
+        thread.Start()
+        Return thread
+    End Function
+
     Public Sub Drive(show As Action, ParamArray steps() As Func(Of Boolean))
         Dim failure As Exception = Nothing
-        Dim ui As New Thread(
+        Dim done As New ManualResetEvent(False)
+        work.Add(
             Sub()
                 Dim i = 0
                 Dim deadline = Now.AddSeconds(30)
@@ -28,10 +45,9 @@ Public Module FormDriver
                 timer.Start()
                 show()
                 timer.Stop()
+                done.Set()
             End Sub)
-        ui.SetApartmentState(ApartmentState.STA)
-        ui.Start()
-        Assert.True(ui.Join(60000), "the forms did not close")
+        Assert.True(done.WaitOne(60000), "the forms did not close")
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
@@ -40,6 +56,11 @@ Public Module FormDriver
         Application.OpenForms(0).BeginInvoke(action)
         Return True
     End Function
+
+    ' Clicks a control that has no PerformClick, such as a PictureBox.
+    Public Sub Click(target As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(target, {EventArgs.Empty})
+    End Sub
 
     Public Function OpenForm(Of T As Form)() As T
         Return Application.OpenForms.OfType(Of T)().FirstOrDefault()
