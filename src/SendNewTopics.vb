@@ -60,7 +60,7 @@ Public Class SendNewTopics
 
             ProgressBar1.Visible = True
             Dim smtp As New SmtpClient
-            smtp.Host = "smtp.gmail.com"
+            smtp.Host = ConfigurationManager.AppSettings("SmtpHost")
             smtp.Port = 587
             smtp.EnableSsl = True
             smtp.Timeout = 5000 '5 seconds

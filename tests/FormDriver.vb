@@ -57,9 +57,10 @@ Public Module FormDriver
         Return True
     End Function
 
-    ' Clicks a control that has no PerformClick, such as a PictureBox.
-    Public Sub Click(target As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(target, {EventArgs.Empty})
+    ' Raises an event the way Windows Forms does, such as a PictureBox's Click ("OnClick") or
+    ' a TextBox's Leave ("OnLeave").
+    Public Sub Trigger(target As Control, handler As String)
+        GetType(Control).GetMethod(handler, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(target, {EventArgs.Empty})
     End Sub
 
     Public Function OpenForm(Of T As Form)() As T

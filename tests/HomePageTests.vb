@@ -105,9 +105,9 @@ Public Class HomePageTests
                 Drive(Sub() Call New HomePage().ShowDialog(),
                       AddressOf Loaded,
                       Function()
-                          Click(Home().OpenLink0)
-                          Click(Home().OpenLink1)
-                          Click(Home().OpenLink2)
+                          Trigger(Home().OpenLink0, "OnClick")
+                          Trigger(Home().OpenLink1, "OnClick")
+                          Trigger(Home().OpenLink2, "OnClick")
                           Return True
                       End Function,
                       Function() IO.File.Exists(ran),
