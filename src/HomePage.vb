@@ -63,6 +63,7 @@ L0:
     End Sub
 
     Private Sub Load0_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles Load0.RunWorkerCompleted
+        If Restarted(Load0) Then Exit Sub
         On Error Resume Next
 
         ' A negative ID means there is no article for this slot, for example on the last page or
@@ -77,11 +78,14 @@ L0:
         Dim Delim() = {vbCrLf}
         Dim data As String
         ' Article file lines: 0 title, 1 picture URL, 2 notes, 3 article link. Under Resume Next a
-        ' failing step is skipped, so a failed download (e.Result then throws) or a short file can
-        ' leave this panel with its earlier title and notes.
+        ' failing step is skipped, so a failed download (e.Result then throws) or a short file
+        ' leaves the title, notes or picture that it lacks empty.
         data = e.Result
         Dim lines() = data.Split(Delim, StringSplitOptions.None)
         ListBox0.Items.Clear()
+        Titel0.Text = ""
+        Notes0.Text = ""
+        Photo0.Image = Nothing
         For Each line As String In lines
             ListBox0.Items.Add(line)
         Next
@@ -102,6 +106,7 @@ L0:
     End Sub
 
     Private Sub Load1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles Load1.RunWorkerCompleted
+        If Restarted(Load1) Then Exit Sub
         On Error Resume Next
 
         If ID1.Text < 0 Then
@@ -114,6 +119,9 @@ L0:
         data = e.Result
         Dim lines() = data.Split(Delim, StringSplitOptions.None)
         ListBox1.Items.Clear()
+        Titel1.Text = ""
+        Notes1.Text = ""
+        Photo1.Image = Nothing
         For Each line As String In lines
             ListBox1.Items.Add(line)
         Next
@@ -132,6 +140,7 @@ L0:
     End Sub
 
     Private Sub Load2_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles Load2.RunWorkerCompleted
+        If Restarted(Load2) Then Exit Sub
         On Error Resume Next
 
         If ID2.Text < 0 Then
@@ -144,6 +153,9 @@ L0:
         data = e.Result
         Dim lines() = data.Split(Delim, StringSplitOptions.None)
         ListBox2.Items.Clear()
+        Titel2.Text = ""
+        Notes2.Text = ""
+        Photo2.Image = Nothing
         For Each line As String In lines
             ListBox2.Items.Add(line)
         Next
@@ -162,6 +174,7 @@ L0:
     End Sub
 
     Private Sub Load3_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles Load3.RunWorkerCompleted
+        If Restarted(Load3) Then Exit Sub
         On Error Resume Next
 
         If ID3.Text < 0 Then
@@ -175,6 +188,9 @@ L0:
         data = e.Result
         Dim lines() = data.Split(Delim, StringSplitOptions.None)
         ListBox3.Items.Clear()
+        Titel3.Text = ""
+        Notes3.Text = ""
+        Photo3.Image = Nothing
         For Each line As String In lines
             ListBox3.Items.Add(line)
         Next
@@ -192,6 +208,7 @@ L0:
     End Sub
 
     Private Sub Load4_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles Load4.RunWorkerCompleted
+        If Restarted(Load4) Then Exit Sub
         On Error Resume Next
 
         If ID4.Text < 0 Then
@@ -204,6 +221,9 @@ L0:
         data = e.Result
         Dim lines() = data.Split(Delim, StringSplitOptions.None)
         ListBox4.Items.Clear()
+        Titel4.Text = ""
+        Notes4.Text = ""
+        Photo4.Image = Nothing
         For Each line As String In lines
             ListBox4.Items.Add(line)
         Next
@@ -222,6 +242,7 @@ L0:
     End Sub
 
     Private Sub Load5_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles Load5.RunWorkerCompleted
+        If Restarted(Load5) Then Exit Sub
         On Error Resume Next
 
         If ID5.Text < 0 Then
@@ -234,6 +255,9 @@ L0:
         data = e.Result
         Dim lines() = data.Split(Delim, StringSplitOptions.None)
         ListBox5.Items.Clear()
+        Titel5.Text = ""
+        Notes5.Text = ""
+        Photo5.Image = Nothing
         For Each line As String In lines
             ListBox5.Items.Add(line)
         Next
@@ -290,6 +314,24 @@ L0:
         OpenArticleLink(ListBox5.Items(3))
     End Sub
 
+    ' Workers that a page button found still downloading for the previous IDs.
+    Private Rerun As New List(Of System.ComponentModel.BackgroundWorker)
+
+    Private Sub StartLoad(worker As System.ComponentModel.BackgroundWorker)
+        If Not worker.IsBusy Then
+            worker.RunWorkerAsync()
+        ElseIf Not Rerun.Contains(worker) Then
+            Rerun.Add(worker)
+        End If
+    End Sub
+
+    ' Drops a result that was downloaded for the previous IDs, and downloads the slot again.
+    Private Function Restarted(worker As System.ComponentModel.BackgroundWorker) As Boolean
+        If Not Rerun.Remove(worker) Then Return False
+        worker.RunWorkerAsync()
+        Return True
+    End Function
+
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
         On Error Resume Next
         ' Moves to older articles. It stops once ID5 is 0 or below, because the oldest index
@@ -306,14 +348,13 @@ L0:
         ID4.Text = ID4.Text - 6
         ID5.Text = ID5.Text - 6
 
-        ' A worker that is still busy from the last load throws here. Resume Next skips it, and
-        ' the other workers still start.
-        Load0.RunWorkerAsync() 'Load the Latest Articles
-        Load1.RunWorkerAsync()
-        Load2.RunWorkerAsync()
-        Load3.RunWorkerAsync()
-        Load4.RunWorkerAsync()
-        Load5.RunWorkerAsync()
+        ' A worker that is still busy from the last load runs again once it finishes.
+        StartLoad(Load0) 'Load the Latest Articles
+        StartLoad(Load1)
+        StartLoad(Load2)
+        StartLoad(Load3)
+        StartLoad(Load4)
+        StartLoad(Load5)
 
     End Sub
 
@@ -332,12 +373,12 @@ L0:
         ID4.Text = ID4.Text + 6
         ID5.Text = ID5.Text + 6
 
-        Load0.RunWorkerAsync() 'Load the Latest Articles
-        Load1.RunWorkerAsync()
-        Load2.RunWorkerAsync()
-        Load3.RunWorkerAsync()
-        Load4.RunWorkerAsync()
-        Load5.RunWorkerAsync()
+        StartLoad(Load0) 'Load the Latest Articles
+        StartLoad(Load1)
+        StartLoad(Load2)
+        StartLoad(Load3)
+        StartLoad(Load4)
+        StartLoad(Load5)
 
     End Sub
 

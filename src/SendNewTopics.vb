@@ -15,8 +15,10 @@ Public Class SendNewTopics
                 Using webResponse As WebResponse = webRequest.GetResponse()
                     Using stream As Stream = webResponse.GetResponseStream()
                         ' Image.FromStream needs its stream open for the image's lifetime, so it
-                        ' is copied into a new Bitmap before the stream is disposed.
-                        imageFromURL = New Bitmap(Image.FromStream(stream))
+                        ' is copied into a new Bitmap before both are disposed.
+                        Using original As Image = Image.FromStream(stream)
+                            imageFromURL = New Bitmap(original)
+                        End Using
                     End Using
                 End Using
             End If
@@ -59,20 +61,25 @@ Public Class SendNewTopics
         Try
 
             ProgressBar1.Visible = True
-            Dim smtp As New SmtpClient
-            smtp.Host = ConfigurationManager.AppSettings("SmtpHost")
-            smtp.Port = 587
-            smtp.EnableSsl = True
-            smtp.Timeout = 5000 '5 seconds
-            smtp.Credentials = New Net.NetworkCredential("sender@mail.example", "<SMTP_PASSWORD>")
-            Dim m As New MailMessage
-            m.To.Add("topics@mail.example")
-            m.From = New MailAddress("sender@mail.example")
-            ' Field order is fixed: title, image link, description, article link, computer name,
-            ' user name, joined by semicolons.
-            m.Body = Title.Text & ";" & photolink.Text & ";" & notes.Text & ";" & dlink.Text & ";" & PCName.Text & ";" & UserName.Text
-            m.Subject = "NewTopic"
-            smtp.Send(m)
+            ' Sending blocks this thread, so the progress bar is shown first.
+            Application.DoEvents()
+            Using smtp As New SmtpClient
+                smtp.Host = ConfigurationManager.AppSettings("SmtpHost")
+                smtp.Port = 587
+                smtp.EnableSsl = True
+                smtp.Timeout = 5000 '5 seconds
+                smtp.Credentials = New Net.NetworkCredential("sender@mail.example", "<SMTP_PASSWORD>")
+                Using m As New MailMessage
+                    m.To.Add("topics@mail.example")
+                    m.From = New MailAddress("sender@mail.example")
+                    ' Field order is fixed: title, image link, description, article link, computer
+                    ' name, user name, joined by semicolons, so a semicolon in the title or the
+                    ' description is sent as a comma.
+                    m.Body = Title.Text.Replace(";", ",") & ";" & photolink.Text & ";" & notes.Text.Replace(";", ",") & ";" & dlink.Text & ";" & PCName.Text & ";" & UserName.Text
+                    m.Subject = "NewTopic"
+                    smtp.Send(m)
+                End Using
+            End Using
             ProgressBar1.Visible = False
             MessageBox.Show("تم ارسال مقالك بنجاح يتم المراجعة والعرض  شكرا لك ", "نجاح العملية", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
             ' The form closes only after a successful send; on failure it stays open with the

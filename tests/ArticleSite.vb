@@ -5,6 +5,8 @@ Public Class ArticleSite
 
     Public Const Root = "http://localhost:8765/"
     Public ReadOnly Files As New Dictionary(Of String, Byte())
+    ' Milliseconds that each answer waits, one request after the other, like a slow connection.
+    Public Delay As Integer
     Private ReadOnly listener As New Net.HttpListener
 
     Public Sub New(articles As Integer)
@@ -31,6 +33,7 @@ Public Class ArticleSite
         Try
             Do
                 Dim context = listener.GetContext()
+                Thread.Sleep(Delay)
                 Dim body As Byte() = Nothing
                 If Files.TryGetValue(context.Request.Url.AbsolutePath.TrimStart("/"c), body) Then
                     context.Response.OutputStream.Write(body, 0, body.Length)

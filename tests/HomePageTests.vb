@@ -80,6 +80,24 @@ Public Class HomePageTests
     End Sub
 
     <Fact>
+    Public Sub PageButtonWhileArticlesDownloadShowsTheNewPage()
+        Using New ArticleSite(8) With {.Delay = 300}
+            Drive(Sub() Call New HomePage().ShowDialog(),
+                  Function() Home().Load0.IsBusy,
+                  Function()
+                      Home().Button2.PerformClick()
+                      Return True
+                  End Function,
+                  AddressOf Loaded,
+                  Function()
+                      Assert.Equal({True, True, False, False, False, False}, Shown())
+                      Assert.Equal({"Title 1", "Title 0"}, Titles().Take(2))
+                      Return True
+                  End Function)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub FailedIndexDownloadStartsNoArticleWorker()
         Drive(Sub() Call New HomePage().ShowDialog(),
               Function() Not Home().LoadGate.IsBusy,
