@@ -101,14 +101,10 @@ Public Class SendNewTopics
 
     Private Sub SendNewTopics_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        Dim computername2 As String
         ' These status labels are read back into the mail body when sending.
-        computername2 = CreateObject("wscript.Network").computername 'returns computer name
-        PCName.Text = computername2
+        PCName.Text = CreateObject("wscript.Network").computername 'returns computer name
 
-        Dim computername21 As String
-        computername21 = CreateObject("wscript.Network").UserName 'returns user name
-        UserName.Text = computername21
+        UserName.Text = CreateObject("wscript.Network").UserName 'returns user name
 
     End Sub
 
